@@ -4,10 +4,11 @@ Public Class About
     End Sub
 
     ''' <summary>
-    ''' Formats with the current culture's calendar, so the year string follows that calendar.
+    ''' Formats with the invariant culture, so the year is the Gregorian one whatever the current
+    ''' culture's calendar.
     ''' </summary>
     Public Shared Function GetTimestamp(value As DateTime) As String
-        Return value.ToString("yyyy")
+        Return value.ToString("yyyy", Globalization.CultureInfo.InvariantCulture)
     End Function
 
     Private Sub About_Load(sender As Object, e As EventArgs) Handles MyBase.Load

@@ -237,7 +237,7 @@ Public Class PanelDepend
         BtnCheckSdk.Enabled = True
         BtnCheckJdk.Enabled = True
         BtnCheckNode.Enabled = True
-        Dialog.Hide()
+        Dialog.Close()
     End Sub
 
 
@@ -254,7 +254,7 @@ Public Class PanelDepend
         ' exits.
         BwCheck.WorkerSupportsCancellation = False
         ' The worker must start before ShowDialog, because ShowDialog blocks until
-        ' RunWorkerCompleted calls Dialog.Hide.
+        ' RunWorkerCompleted calls Dialog.Close.
         BwCheck.RunWorkerAsync()
         Dialog.ShowDialog()
     End Sub

@@ -1,0 +1,162 @@
+<Collection("Program")>
+Public Class OptionsTests
+    Private ReadOnly Settings As Melrofen.My.MySettings = Melrofen.My.Settings
+
+    ''' <summary>
+    ''' Options, open on the page of the tree node at Index under General (-1: General itself).
+    ''' </summary>
+    Private Shared Function Opened(Of T As Control)(Index As Integer, ByRef Page As T) As Options
+        Dim O As New Options
+        O.Show()
+        O.TreeOptions.SelectedNode = If(Index < 0, O.TreeOptions.Nodes(0), O.TreeOptions.Nodes(0).Nodes(Index))
+        Page = DirectCast(O.Panel1.Controls(0), T)
+        Return O
+    End Function
+
+    <Fact>
+    Public Sub BuildSettingsAreSavedWhenOptionsClosesAndLoadAnew()
+        Dim Page As PanelBuild = Nothing
+        Try
+            Using O As Options = Opened(2, Page)
+                Assert.Equal("Build", O.Tab1.Text)
+                Page.NumHeap.Value = 4
+                Page.BtnApply.PerformClick()
+                Page.CbIgnore.Checked = True
+                Page.CbAsk.Checked = True
+                Assert.False(Page.TbLocation.Enabled)
+                O.Close()
+            End Using
+            Settings.Reload()
+            Assert.Equal({"4", "True", "True"}, {Settings.Heap.ToString(), Settings.IgnoreDependencies.ToString(), Settings.Ask.ToString()})
+        Finally
+            Settings.Heap = 1
+            Settings.IgnoreDependencies = False
+            Settings.Ask = False
+            Settings.Save()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub GeneralListsTheLanguagesAndKeepsTheDesktopShortcut()
+        Dim Shortcut As String = Environment.GetFolderPath(Environment.SpecialFolder.CommonDesktopDirectory) & "\Melrofen.lnk"
+        Dim Page As PanelGeneral = Nothing
+        Using O As Options = Opened(-1, Page)
+            Assert.Equal({"English"}, Page.CbLang.Items.Cast(Of String))
+            Assert.Equal("English", Page.CbLang.SelectedItem)
+            Page.CbShortcut.Checked = True
+            Assert.True(File.Exists(Shortcut))
+        End Using
+        Using O As Options = Opened(-1, Page)
+            Assert.True(Page.CbShortcut.Checked)
+            Page.CbShortcut.Checked = False
+            Assert.False(File.Exists(Shortcut))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DependencyChecksFollowTheTools()
+        Dim Page As PanelDepend = Nothing
+        Dim Home As String = Environment.GetEnvironmentVariable("ANDROID_HOME")
+        ' Saved results opposite to what the checks find, so each label must change.
+        Settings.Jdk = False
+        Settings.Cordova = True
+        Settings.AndroidSdk = True
+        Try
+            Using O As Options = Opened(1, Page)
+                Dim Wait As New List(Of String)
+                WhenShown(Of ProgressDialog)(Sub(D) Wait.Add(D.LabelWait.Text & " " & (D.PictureBox1.Image IsNot Nothing)))
+                Console.WriteLine("ctx0=" & Threading.SynchronizationContext.Current.GetType().Name)
+                Page.BtnCheckJdk.PerformClick()
+                Assert.Equal({"Please Wait... True"}, Wait)
+                Assert.Equal({"JDK installed.", "True"}, {Page.LabelJdk.Text, Settings.Jdk.ToString()})
+                Assert.Equal(Color.Green, Page.LabelJdk.ForeColor)
+
+                Console.WriteLine("ctx=" & Threading.SynchronizationContext.Current.GetType().Name & " enabled=" & Page.BtnCheckCordova.Enabled & " canselect=" & Page.BtnCheckCordova.CanSelect & " visible=" & O.Visible & " oenabled=" & O.Enabled)
+                Page.BtnCheckCordova.PerformClick()
+                Assert.Equal({"Cordova not installed. Press 'How to install' button then check it.", "False"}, {Page.LabelCordova.Text, Settings.Cordova.ToString()})
+                Assert.Equal(Color.Red, Page.LabelCordova.ForeColor)
+
+                Environment.SetEnvironmentVariable("ANDROID_HOME", Nothing)
+                Page.BtnCheckSdk.PerformClick()
+                Assert.Equal({"Android SDK not installed. Press 'How to install' button then check it.", "False"}, {Page.LabelSdk.Text, Settings.AndroidSdk.ToString()})
+                Environment.SetEnvironmentVariable("ANDROID_HOME", "/opt/android-sdk")
+                Page.BtnCheckSdk.PerformClick()
+                Assert.Equal({"Android SDK installed.", "True"}, {Page.LabelSdk.Text, Settings.AndroidSdk.ToString()})
+                Assert.True(Page.BtnCheckNode.Enabled)
+            End Using
+        Finally
+            Environment.SetEnvironmentVariable("ANDROID_HOME", Home)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Fills every field of Create Keystore, for a keystore at KeystorePath.
+    ''' </summary>
+    Private Shared Sub Fill(Page As PanelKeystore, KeystorePath As String)
+        Page.TbKeystorePath.Text = KeystorePath
+        Page.TbKeystorePass2.Text = "secret1"
+        Page.TbAliasName2.Text = "release"
+        Page.TbAliasPass2.Text = "secret2"
+        Page.TbCN.Text = "Jane Doe"
+        Page.TbOU.Text = "Apps"
+        Page.TbOrganization.Text = "Example"
+        Page.TbCity.Text = "Berlin"
+        Page.TbState.Text = "Berlin"
+        Page.TbCountry.Text = "DE"
+    End Sub
+
+    <Fact>
+    Public Sub GenerateCreatesTheKeystoreWithKeytool()
+        Dim KeystorePath As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName() & ".keystore")
+        Dim Page As PanelKeystore = Nothing
+        Using O As Options = Opened(0, Page)
+            Fill(Page, KeystorePath)
+            Dim Said As New List(Of String)
+            WhenMessage(Said)
+            Page.BtnGenerate.PerformClick()
+            Assert.False(Page.BtnGenerate.Enabled)
+            WaitFor(Function() Page.BtnGenerate.Enabled)
+
+            Assert.StartsWith("Keystore Created: ", Assert.Single(Said))
+            Assert.Contains("[Storing " & KeystorePath & "]", Said(0))
+            Assert.True(New FileInfo(KeystorePath).Length > 0)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub GenerateRefusesAShortFieldAndRunsNothing()
+        Dim KeystorePath As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName() & ".keystore")
+        Dim Page As PanelKeystore = Nothing
+        Using O As Options = Opened(0, Page)
+            Dim Said As New List(Of String)
+            Fill(Page, KeystorePath)
+            Page.TbCity.Text = "B"
+            WhenMessage(Said)
+            Page.BtnGenerate.PerformClick()
+
+            Assert.Equal({"Error: Please fill in all the details."}, Said)
+            Assert.True(Page.BtnGenerate.Enabled)
+            Assert.False(File.Exists(KeystorePath))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub KeystoreToLoadIsKeptInSettings()
+        Dim Page As PanelKeystore = Nothing
+        Try
+            Using O As Options = Opened(0, Page)
+                Page.TbKeystore.Text = "/home/user/release.keystore"
+                Page.TbAliasName.Text = "release"
+                O.Close()
+            End Using
+            Settings.Reload()
+            Using O As Options = Opened(0, Page)
+                Assert.Equal({"/home/user/release.keystore", "release"}, {Page.TbKeystore.Text, Page.TbAliasName.Text})
+            End Using
+        Finally
+            Settings.KeystorePath = ""
+            Settings.AliasName = ""
+            Settings.Save()
+        End Try
+    End Sub
+End Class
