@@ -27,7 +27,7 @@ Public Class OptionsTests
                 O.Close()
             End Using
             Settings.Reload()
-            Assert.Equal({"4", "True", "True"}, {Settings.Heap.ToString(), Settings.IgnoreDependencies.ToString(), Settings.Ask.ToString()})
+            Assert.Equal({"4", "True", "True", "English"}, {Settings.Heap.ToString(), Settings.IgnoreDependencies.ToString(), Settings.Ask.ToString(), Settings.Language})
         Finally
             Settings.Heap = 1
             Settings.IgnoreDependencies = False

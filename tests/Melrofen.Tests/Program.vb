@@ -10,6 +10,8 @@ Public Class Program
     Private ReadOnly Made As Boolean = Not Directory.Exists(Lang)
 
     Public Sub New()
+        ' The saved settings go to a folder of this run's own, so each run starts from the defaults.
+        Environment.SetEnvironmentVariable("XDG_DATA_HOME", Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName)
         Directory.CreateDirectory(Lang)
         File.Copy(English, Path.Combine(Lang, "English.lng"), True)
     End Sub
