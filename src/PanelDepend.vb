@@ -237,7 +237,7 @@ Public Class PanelDepend
         BtnCheckSdk.Enabled = True
         BtnCheckJdk.Enabled = True
         BtnCheckNode.Enabled = True
-        Dialog.Close()
+        Dialog.DialogResult = DialogResult.OK
     End Sub
 
 
@@ -254,7 +254,7 @@ Public Class PanelDepend
         ' exits.
         BwCheck.WorkerSupportsCancellation = False
         ' The worker must start before ShowDialog, because ShowDialog blocks until
-        ' RunWorkerCompleted calls Dialog.Close.
+        ' RunWorkerCompleted sets Dialog.DialogResult.
         BwCheck.RunWorkerAsync()
         Dialog.ShowDialog()
     End Sub

@@ -11,12 +11,13 @@ Public Module Dialogs
     End Sub
 
     ''' <summary>
-    ''' Notes the next message box as "Caption: Text" in Said, then closes it.
+    ''' Notes the next message box as "Caption: Text" in Said, then closes it. Under Mono with a
+    ''' window manager, Close can miss a modal window that has just been shown; DialogResult ends it.
     ''' </summary>
     Public Sub WhenMessage(Said As List(Of String))
         WhenShown("MessageBoxForm", Sub(F)
                                          Said.Add(F.Text & ": " & F.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(F))
-                                         F.Close()
+                                         F.DialogResult = DialogResult.OK
                                      End Sub)
     End Sub
 

@@ -18,7 +18,7 @@ Public Class MainTests
             For I As Integer = 0 To 3
                 WhenShown(Dialogs(I), Sub(F)
                                           Opened.Add(F.Text)
-                                          F.Close()
+                                          F.DialogResult = DialogResult.Cancel
                                       End Sub)
                 Buttons(I).PerformClick()
             Next
@@ -126,7 +126,7 @@ Public Class MainTests
                 WhenShown(Of About)(Sub(D)
                                         Texts = {D.LabelVersion.Text, D.LabelCopyright.Text, D.LinkSite.Text, D.LinkMail.Text}
                                         Logo = D.PictureBox1.Image
-                                        D.Close()
+                                        D.DialogResult = DialogResult.Cancel
                                     End Sub)
                 M.BtnAbout.PerformClick()
 

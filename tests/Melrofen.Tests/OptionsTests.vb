@@ -65,13 +65,11 @@ Public Class OptionsTests
             Using O As Options = Opened(1, Page)
                 Dim Wait As New List(Of String)
                 WhenShown(Of ProgressDialog)(Sub(D) Wait.Add(D.LabelWait.Text & " " & (D.PictureBox1.Image IsNot Nothing)))
-                Console.WriteLine("ctx0=" & Threading.SynchronizationContext.Current.GetType().Name)
                 Page.BtnCheckJdk.PerformClick()
                 Assert.Equal({"Please Wait... True"}, Wait)
                 Assert.Equal({"JDK installed.", "True"}, {Page.LabelJdk.Text, Settings.Jdk.ToString()})
                 Assert.Equal(Color.Green, Page.LabelJdk.ForeColor)
 
-                Console.WriteLine("ctx=" & Threading.SynchronizationContext.Current.GetType().Name & " enabled=" & Page.BtnCheckCordova.Enabled & " canselect=" & Page.BtnCheckCordova.CanSelect & " visible=" & O.Visible & " oenabled=" & O.Enabled)
                 Page.BtnCheckCordova.PerformClick()
                 Assert.Equal({"Cordova not installed. Press 'How to install' button then check it.", "False"}, {Page.LabelCordova.Text, Settings.Cordova.ToString()})
                 Assert.Equal(Color.Red, Page.LabelCordova.ForeColor)
@@ -87,6 +85,42 @@ Public Class OptionsTests
         Finally
             Environment.SetEnvironmentVariable("ANDROID_HOME", Home)
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub EveryFastCheckEndsWithTheDialogGone()
+        Using M As New Main
+            M.Show()
+            Dim Seen As New List(Of String)
+            WhenShown(Of Options)(Sub(O)
+                                      O.TreeOptions.SelectedNode = O.TreeOptions.Nodes(0).Nodes(1)
+                                      Dim Page As PanelDepend = DirectCast(O.Panel1.Controls(0), PanelDepend)
+                                      For I As Integer = 1 To 5
+                                          ' A dialog still up after the deadline is closed, and the check fails.
+                                          Dim Stuck As Boolean = False
+                                          Using Deadline As New Timer With {.Interval = 10000}
+                                              AddHandler Deadline.Tick, Sub()
+                                                                            Deadline.Stop()
+                                                                            Stuck = True
+                                                                            For Each D As ProgressDialog In Application.OpenForms.OfType(Of ProgressDialog).ToList()
+                                                                                D.DialogResult = DialogResult.Cancel
+                                                                                D.Hide()
+                                                                            Next
+                                                                        End Sub
+                                              Deadline.Start()
+                                              Page.BtnCheckCordova.PerformClick()
+                                          End Using
+                                          ' A user's next press comes after the window manager has handed the focus back.
+                                          Dim Pause As Date = Date.Now.AddSeconds(1)
+                                          WaitFor(Function() Date.Now > Pause)
+                                          Seen.Add(Stuck & " " & Application.OpenForms.OfType(Of ProgressDialog).Any(Function(D) D.Visible) & " " & Page.BtnCheckCordova.Enabled & " " & Page.BtnCheckNode.Enabled)
+                                      Next
+                                      O.DialogResult = DialogResult.Cancel
+                                  End Sub)
+            M.BtnOptions.PerformClick()
+
+            Assert.Equal(Enumerable.Repeat("False False True True", 5), Seen)
+        End Using
     End Sub
 
     ''' <summary>
