@@ -27,16 +27,17 @@ Partial Class Main
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
         Me.BtnAddVariable = New System.Windows.Forms.ToolStripButton()
         Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator()
-        Me.BtnOptions = New System.Windows.Forms.ToolStripButton()
+        Me.BtnMelrofen = New System.Windows.Forms.ToolStripDropDownButton()
+        Me.BtnOptions = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator3 = New System.Windows.Forms.ToolStripSeparator()
-        Me.BtnAbout = New System.Windows.Forms.ToolStripButton()
+        Me.BtnAbout = New System.Windows.Forms.ToolStripMenuItem()
         Me.ListVariables = New System.Windows.Forms.ListBox()
         Me.ToolStrip1.SuspendLayout()
         Me.SuspendLayout()
         '
         'ToolStrip1
         '
-        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BtnNewProject, Me.ToolStripSeparator1, Me.BtnAddVariable, Me.ToolStripSeparator2, Me.BtnOptions, Me.ToolStripSeparator3, Me.BtnAbout})
+        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BtnNewProject, Me.ToolStripSeparator1, Me.BtnAddVariable, Me.ToolStripSeparator2, Me.BtnMelrofen})
         Me.ToolStrip1.Location = New System.Drawing.Point(0, 0)
         Me.ToolStrip1.Name = "ToolStrip1"
         Me.ToolStrip1.Size = New System.Drawing.Size(624, 25)
@@ -59,6 +60,12 @@ Partial Class Main
         'ToolStripSeparator2
         '
         Me.ToolStripSeparator2.Name = "ToolStripSeparator2"
+        '
+        'BtnMelrofen
+        '
+        Me.BtnMelrofen.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BtnOptions, Me.ToolStripSeparator3, Me.BtnAbout})
+        Me.BtnMelrofen.Name = "BtnMelrofen"
+        Me.BtnMelrofen.Text = "Melrofen"
         '
         'BtnOptions
         '
@@ -104,8 +111,9 @@ Partial Class Main
     Friend WithEvents ToolStripSeparator1 As ToolStripSeparator
     Friend WithEvents BtnAddVariable As ToolStripButton
     Friend WithEvents ToolStripSeparator2 As ToolStripSeparator
-    Friend WithEvents BtnOptions As ToolStripButton
+    Friend WithEvents BtnMelrofen As ToolStripDropDownButton
+    Friend WithEvents BtnOptions As ToolStripMenuItem
     Friend WithEvents ToolStripSeparator3 As ToolStripSeparator
-    Friend WithEvents BtnAbout As ToolStripButton
+    Friend WithEvents BtnAbout As ToolStripMenuItem
     Friend WithEvents ListVariables As ListBox
 End Class

@@ -22,6 +22,8 @@ Public Class Main
     Private Sub Main_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Text = Language.GetString("MELROFEN")
         ToolStrip1.Renderer = New MyRenderer
+        ' Under Mono a drop-down doesn't take its ToolStrip's renderer, which draws its separators.
+        BtnMelrofen.DropDown.Renderer = ToolStrip1.Renderer
 
         If Language.GetBoolean("RIGHT_TO_LEFT") Then
             For Each Ctrl As Control In Me.Controls
@@ -33,6 +35,7 @@ Public Class Main
         Try
             BtnNewProject.Text = Language.GetString2("TOOLBAR", "NEW_PROJECT")
             BtnAddVariable.Text = Language.GetString2("PLUGINS", "ADD_VARIABLE")
+            BtnMelrofen.Text = Language.GetString("MELROFEN")
             BtnOptions.Text = Language.GetString("OPTIONS")
             BtnAbout.Text = Language.GetString2("ABOUT", "ABOUT_MELROFEN")
         Catch ex As Exception

@@ -10,10 +10,21 @@ Public Class MainTests
             M.Show()
             Assert.Equal("Melrofen", M.Text)
             Assert.IsType(Of MyRenderer)(M.ToolStrip1.Renderer)
-            Assert.Equal({"New Project", "", "Add Variable", "", "Options", "", "About Melrofen"}, M.ToolStrip1.Items.Cast(Of ToolStripItem).Select(Function(I) I.Text))
+            Assert.Equal({"New Project", "", "Add Variable", "", "Melrofen"}, M.ToolStrip1.Items.Cast(Of ToolStripItem).Select(Function(I) I.Text))
+            Assert.Equal({"Options", "", "About Melrofen"}, M.BtnMelrofen.DropDownItems.Cast(Of ToolStripItem).Select(Function(I) I.Text))
+
+            ' The drop-down's separator is MyRenderer's: a light band across its row.
+            Assert.IsType(Of MyRenderer)(M.BtnMelrofen.DropDown.Renderer)
+            M.BtnMelrofen.ShowDropDown()
+            Using Shot As New Bitmap(M.BtnMelrofen.DropDown.Width, M.BtnMelrofen.DropDown.Height)
+                M.BtnMelrofen.DropDown.DrawToBitmap(Shot, New Rectangle(Point.Empty, Shot.Size))
+                Dim Band As Rectangle = M.ToolStripSeparator3.Bounds
+                Assert.Equal(Color.FromArgb(234, 240, 255).ToArgb(), Shot.GetPixel(Band.Left + Band.Width \ 2, Band.Top).ToArgb())
+            End Using
+            M.BtnMelrofen.HideDropDown()
 
             Dim Opened As New List(Of String)
-            Dim Buttons As ToolStripButton() = {M.BtnNewProject, M.BtnAddVariable, M.BtnOptions, M.BtnAbout}
+            Dim Buttons As ToolStripItem() = {M.BtnNewProject, M.BtnAddVariable, M.BtnOptions, M.BtnAbout}
             Dim Dialogs As String() = {"NewProject", "AddVariable", "Options", "About"}
             For I As Integer = 0 To 3
                 WhenShown(Dialogs(I), Sub(F)
