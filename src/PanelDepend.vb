@@ -147,9 +147,13 @@ Public Class PanelDepend
         ' Commands run from Main.PathData, so a local tool copy there can affect the result.
         Pro.StartInfo.WorkingDirectory = Main.PathData
         Pro.Start()
-        Pro.WaitForExit()
+        ' Both pipes are drained before the wait, the error stream alongside the output: a tool
+        ' that fills either pipe would otherwise block and never exit.
+        Dim ErrorRead = Pro.StandardError.ReadToEndAsync()
         Dim Output As String = Pro.StandardOutput.ReadToEnd()
-        Dim [Error] As String = Pro.StandardError.ReadToEnd()
+        Dim [Error] As String = ErrorRead.Result
+        Pro.WaitForExit()
+        Pro.Dispose()
 
 
         ' Any error-stream text counts as failure, except text mentioning _JAVA_OPTIONS, which a

@@ -41,6 +41,27 @@ Public Module Dialogs
     End Sub
 
     ''' <summary>
+    ''' Presses a button that shows the progress dialog. A dialog still up after ten seconds is
+    ''' closed; the answer tells whether it had to be.
+    ''' </summary>
+    Public Function StuckAfterPressing(Button As Button) As Boolean
+        Dim Stuck As Boolean = False
+        Using Deadline As New Windows.Forms.Timer With {.Interval = 10000}
+            AddHandler Deadline.Tick, Sub()
+                                          Deadline.Stop()
+                                          Stuck = True
+                                          For Each D As ProgressDialog In Application.OpenForms.OfType(Of ProgressDialog).ToList()
+                                              D.DialogResult = DialogResult.Cancel
+                                              D.Hide()
+                                          Next
+                                      End Sub
+            Deadline.Start()
+            Button.PerformClick()
+        End Using
+        Return Stuck
+    End Function
+
+    ''' <summary>
     ''' Runs the program's queued work until Done holds or a minute has passed.
     ''' </summary>
     Public Sub WaitFor(Done As Func(Of Boolean))

@@ -57,6 +57,8 @@ Public Class OptionsTests
     Public Sub DependencyChecksFollowTheTools()
         Dim Page As PanelDepend = Nothing
         Dim Home As String = Environment.GetEnvironmentVariable("ANDROID_HOME")
+        Dim SearchPath As String = Environment.GetEnvironmentVariable("PATH")
+        Dim Tools As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
         ' Saved results opposite to what the checks find, so each label must change.
         Settings.Jdk = False
         Settings.Cordova = True
@@ -81,9 +83,23 @@ Public Class OptionsTests
                 Page.BtnCheckSdk.PerformClick()
                 Assert.Equal({"Android SDK installed.", "True"}, {Page.LabelSdk.Text, Settings.AndroidSdk.ToString()})
                 Assert.True(Page.BtnCheckNode.Enabled)
+
+                ' A first run of Gradle prints its download's progress, more than a pipe holds.
+                File.WriteAllText(Path.Combine(Tools, "gradle"), "#!/bin/sh" & vbLf & "seq -f 'Downloading https://services.gradle.org/distributions/gradle-8.5-bin.zip %g' 5000" & vbLf & "echo 'Gradle 8.5'" & vbLf)
+                Process.Start("chmod", "+x " & Path.Combine(Tools, "gradle")).WaitForExit()
+                Environment.SetEnvironmentVariable("PATH", Tools & ":" & SearchPath)
+                Assert.False(StuckAfterPressing(Page.BtnCheckGradle))
+                Assert.Equal({"Gradle installed.", "True"}, {Page.LabelGradle.Text, Settings.Gradle.ToString()})
+
+                ' Each tool's row holds its label, Check and How to install in the table's three columns.
+                For Each Tool As String In {"Cordova", "Gradle", "Sdk", "Jdk", "Node"}
+                    Dim Row As Control() = {Page.Controls.Find("Label" & Tool, True)(0), Page.Controls.Find("BtnCheck" & Tool, True)(0), Page.Controls.Find("BtnInstall" & Tool, True)(0)}
+                    Assert.Equal({0, 1, 2}, Row.Select(Function(C) DirectCast(C.Parent, TableLayoutPanel).GetPositionFromControl(C).Column))
+                Next
             End Using
         Finally
             Environment.SetEnvironmentVariable("ANDROID_HOME", Home)
+            Environment.SetEnvironmentVariable("PATH", SearchPath)
         End Try
     End Sub
 
@@ -96,20 +112,7 @@ Public Class OptionsTests
                                       O.TreeOptions.SelectedNode = O.TreeOptions.Nodes(0).Nodes(1)
                                       Dim Page As PanelDepend = DirectCast(O.Panel1.Controls(0), PanelDepend)
                                       For I As Integer = 1 To 5
-                                          ' A dialog still up after the deadline is closed, and the check fails.
-                                          Dim Stuck As Boolean = False
-                                          Using Deadline As New Timer With {.Interval = 10000}
-                                              AddHandler Deadline.Tick, Sub()
-                                                                            Deadline.Stop()
-                                                                            Stuck = True
-                                                                            For Each D As ProgressDialog In Application.OpenForms.OfType(Of ProgressDialog).ToList()
-                                                                                D.DialogResult = DialogResult.Cancel
-                                                                                D.Hide()
-                                                                            Next
-                                                                        End Sub
-                                              Deadline.Start()
-                                              Page.BtnCheckCordova.PerformClick()
-                                          End Using
+                                          Dim Stuck As Boolean = StuckAfterPressing(Page.BtnCheckCordova)
                                           ' A user's next press comes after the window manager has handed the focus back.
                                           Dim Pause As Date = Date.Now.AddSeconds(1)
                                           WaitFor(Function() Date.Now > Pause)
