@@ -112,25 +112,29 @@ Public Class PanelKeystore
 
     Private Shared Function CleanArg(ByVal value As String) As String
         ' Quotes are dropped without any warning, so a password that contains them is stored
-        ' without them.
-        Return value.Replace("""", "")
+        ' without them. Trailing backslashes are doubled, so that the quote after the value still
+        ' closes it.
+        value = value.Replace("""", "")
+        Return value & New String("\"c, value.Length - value.TrimEnd("\"c).Length)
     End Function
 
     Private Sub BackgroundWorker1_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
         Dim Proc As New Process
 
-        Proc.StartInfo.FileName = "cmd.exe"
+        ' keytool is started itself, with no command shell between, so a percent sign or any other
+        ' character in a field reaches it as typed.
+        Proc.StartInfo.FileName = "keytool"
         ' Validity is passed in days as years times 365, so the designer's range of 5 to 27 years
         ' gives 1825 to 9855 days. Every value is wrapped in double quotes, which is why CleanArg
         ' strips quotes from it first. Names and passwords are trimmed, but the keystore path is
-        ' not.
-        Proc.StartInfo.Arguments = "/c keytool -genkey -v -keystore """ & CleanArg(TbKeystorePath.Text) & """" & _
+        ' not. The fields are read on the UI thread, through Invoke.
+        Proc.StartInfo.Arguments = Invoke(New Func(Of String)(Function() "-genkey -v -keystore """ & CleanArg(TbKeystorePath.Text) & """" & _
             " -alias """ & CleanArg(TbAliasName2.Text.Trim) & """" & _
             " -keyalg RSA -keysize 2048" & _
             " -validity " & (NumValidity.Value * 365) & _
             " -dname ""CN=" & CleanArg(TbCN.Text.Trim) & ",OU=" & CleanArg(TbOU.Text.Trim) & ",O=" & CleanArg(TbOrganization.Text.Trim) & ",L=" & CleanArg(TbCity.Text.Trim) & ",S=" & CleanArg(TbState.Text.Trim) & ",C=" & CleanArg(TbCountry.Text.Trim) & """" & _
             " -storepass """ & CleanArg(TbKeystorePass2.Text.Trim) & """" & _
-            " -keypass """ & CleanArg(TbAliasPass2.Text.Trim) & """"
+            " -keypass """ & CleanArg(TbAliasPass2.Text.Trim) & """"))
 
         Proc.StartInfo.UseShellExecute = False
         Proc.StartInfo.CreateNoWindow = True
@@ -143,6 +147,7 @@ Public Class PanelKeystore
         Dim Output, ErrorOutput As String
         Output = Proc.StandardOutput.ReadToEnd
         ErrorOutput = Proc.StandardError.ReadToEnd
+        Proc.Dispose()
 
         ' Success is recognised only by the word "Storing" in the error stream. Any other text
         ' there is shown as a failure.
@@ -153,13 +158,15 @@ Public Class PanelKeystore
         ElseIf Output.Contains("internal") Then
             MessageBox.Show(Output, Main.Language.GetString2("MESSAGES", "ERROR"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Else
-            MessageBox.Show(ErrorOutput, Main.Language.GetString2("MESSAGES", "KEYSTORE_CREATED"), MessageBoxButtons.OK, MessageBoxIcon.Information)
+            MessageBox.Show(Output, Main.Language.GetString2("MESSAGES", "KEYSTORE_CREATED"), MessageBoxButtons.OK, MessageBoxIcon.Information)
         End If
     End Sub
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
-        ' This runs whether keytool succeeded, failed or threw, so the button always comes back.
+        ' This runs whether keytool succeeded, failed or threw, so the button always comes back,
+        ' and a throw is reported.
         BtnGenerate.Enabled = True
+        If e.Error IsNot Nothing Then MessageBox.Show(e.Error.Message, Main.Language.GetString2("MESSAGES", "ERROR"), MessageBoxButtons.OK, MessageBoxIcon.Error)
     End Sub
 
 End Class

@@ -148,6 +148,8 @@ Public Class OptionsTests
         Dim Page As PanelKeystore = Nothing
         Using O As Options = Opened(0, Page)
             Fill(Page, KeystorePath)
+            ' A percent sign and a trailing backslash reach keytool as typed.
+            Page.TbKeystorePass2.Text = "pa%HOME%ss\"
             Dim Said As New List(Of String)
             WhenMessage(Said)
             Page.BtnGenerate.PerformClick()
@@ -156,7 +158,11 @@ Public Class OptionsTests
 
             Assert.StartsWith("Keystore Created: ", Assert.Single(Said))
             Assert.Contains("[Storing " & KeystorePath & "]", Said(0))
-            Assert.True(New FileInfo(KeystorePath).Length > 0)
+            Dim List As New ProcessStartInfo("keytool", "-list -keystore """ & KeystorePath & """ -storepass:env STOREPASS") With {.UseShellExecute = False, .RedirectStandardOutput = True}
+            List.EnvironmentVariables("STOREPASS") = "pa%HOME%ss\"
+            Using Keytool As Process = Process.Start(List)
+                Assert.Contains("release, ", Keytool.StandardOutput.ReadToEnd())
+            End Using
         End Using
     End Sub
 
