@@ -22,6 +22,11 @@ Public Class MyRenderer
         Dim y As Integer = CInt(r.Bottom - r.Height / 2 - 1) ' Calculating the y coordinate 
         Dim [begin] As Integer = r.Left + 25 ' Calculating the left margin 
         Dim [end] As Integer = r.Right - 3 ' Calculating the right margin 
-        e.Graphics.DrawLine(New Pen(linePen), [begin], y, [end], y) ' Drawing the line 
+        Using pen As New Pen(linePen)
+            e.Graphics.DrawLine(pen, [begin], y, [end], y) ' Drawing the line 
+        End Using
+        ' The brushes are released at once, not left to finalization.
+        backBrush.Dispose()
+        linePen.Dispose()
     End Sub
 End Class

@@ -93,6 +93,13 @@ Public Class Options
 
     End Sub
 
+    Private Sub Panel1_ControlRemoved(sender As Object, e As ControlEventArgs) Handles Panel1.ControlRemoved
+
+        ' Controls.Clear only removes the page that a node replaces; it is released here.
+        e.Control.Dispose()
+
+    End Sub
+
     Private Sub Options_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
 
         ' Runs on every close, however the dialog was closed.
