@@ -7,7 +7,7 @@ Public Class About
     ''' Formats with the invariant culture, so the year is the Gregorian one whatever the current
     ''' culture's calendar.
     ''' </summary>
-    Public Shared Function GetTimestamp(value As DateTime) As String
+    Public Shared Function GetYear(value As DateTime) As String
         Return value.ToString("yyyy", Globalization.CultureInfo.InvariantCulture)
     End Function
 
@@ -23,10 +23,10 @@ Public Class About
         LabelVersion.Text = Main.Language.GetString2("ABOUT", "VERSION") & " " & Application.ProductVersion
 
         ' The same year gives a single year; any other gives a range such as 2017-Y.
-        If GetTimestamp(DateTime.Now) = "2017" Then
+        If GetYear(DateTime.Now) = "2017" Then
             LabelCopyright.Text = "Copyright © 2017 ZenmeRex."
         Else
-            LabelCopyright.Text = "Copyright © 2017-" & GetTimestamp(DateTime.Now) & " ZenmeRex."
+            LabelCopyright.Text = "Copyright © 2017-" & GetYear(DateTime.Now) & " ZenmeRex."
         End If
 
         LabelMelrofen.Text = Main.Language.GetString("MELROFEN")
@@ -37,11 +37,11 @@ Public Class About
         LinkMail.LinkArea = New LinkArea(LinkMail.Text.LastIndexOf(":") + 2, LinkMail.Text.Length)
     End Sub
 
-    Private Sub LinkLabel1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkSite.LinkClicked
+    Private Sub LinkSite_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkSite.LinkClicked
         Process.Start("http://appsite.example")
     End Sub
 
-    Private Sub LinkLabel2_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkMail.LinkClicked
+    Private Sub LinkMail_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkMail.LinkClicked
         Process.Start(String.Format("mailto:{0}", "info@appsite.example"))
     End Sub
 End Class
