@@ -1,5 +1,5 @@
 Public Class PanelBuild
-    Private Sub PanelCompiling_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
+    Private Sub PanelBuild_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
         If Main.Language.GetBoolean("RIGHT_TO_LEFT") Then
             For Each C As Control In Me.Controls
                 C.RightToLeft = Windows.Forms.RightToLeft.Yes

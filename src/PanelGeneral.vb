@@ -134,7 +134,7 @@ Public Class PanelGeneral
 
     End Sub
 
-    Private Sub BtnSetLang_Click(sender As Object, e As EventArgs) Handles BtnApply.Click
+    Private Sub BtnApply_Click(sender As Object, e As EventArgs) Handles BtnApply.Click
 
         If MessageBox.Show(Main.Language.GetString2("MESSAGES", "RESTART_APPLICATION"), Main.Language.GetString2("MESSAGES", "CHANGE_LANGUAGE"), MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
             ' The chosen name takes effect only after the restart.
