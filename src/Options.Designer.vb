@@ -23,9 +23,9 @@ Partial Class Options
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim NodeKeystore As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Keystore")
-        Dim NodePaths As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Dependencies")
+        Dim NodeDependencies As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Dependencies")
         Dim NodeBuild As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Build")
-        Dim NodeGeneral As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("General", New System.Windows.Forms.TreeNode() {NodeKeystore, NodePaths, NodeBuild})
+        Dim NodeGeneral As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("General", New System.Windows.Forms.TreeNode() {NodeKeystore, NodeDependencies, NodeBuild})
         Me.TableOptions = New System.Windows.Forms.TableLayoutPanel
         Me.TreeOptions = New System.Windows.Forms.TreeView
         Me.TabOptions = New System.Windows.Forms.TabControl
@@ -63,9 +63,9 @@ Partial Class Options
         NodeKeystore.Name = "NodeKeystore"
         NodeKeystore.Tag = "Keystore"
         NodeKeystore.Text = "Keystore"
-        NodePaths.Name = "NodePaths"
-        NodePaths.Tag = "Dependencies"
-        NodePaths.Text = "Dependencies"
+        NodeDependencies.Name = "NodeDependencies"
+        NodeDependencies.Tag = "Dependencies"
+        NodeDependencies.Text = "Dependencies"
         NodeBuild.Name = "NodeBuild"
         NodeBuild.Tag = "Build"
         NodeBuild.Text = "Build"
