@@ -159,9 +159,9 @@ Public Class PanelDepend
         ' Any error-stream text counts as failure, except text mentioning _JAVA_OPTIONS, which a
         ' JVM prints when that variable is set. Any standard output containing "internal" also
         ' counts as failure.
-        Dim no As Boolean = ([Error].Length > 0 And Not [Error].Contains("_JAVA_OPTIONS")) Or Output.Contains("internal")
+        Dim Failed As Boolean = ([Error].Length > 0 And Not [Error].Contains("_JAVA_OPTIONS")) Or Output.Contains("internal")
 
-        If no Then
+        If Failed Then
 
             If Check = 0 Then
                 SetString(LabelCordova, Main.Language.GetString2("OPTION", "CORDOVA_NOT_INSTALLED"))
