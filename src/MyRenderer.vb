@@ -17,16 +17,16 @@ Public Class MyRenderer
         Dim backBrush As Brush = New SolidBrush(Color.FromArgb(234, 240, 255)) ' Creating a brush of the needed color 
         e.Graphics.FillRectangle(backBrush, r) ' Rendering the background of the separator 
 
-        Dim linePen As Brush = New SolidBrush(Color.FromArgb(190, 195, 203)) ' Creating a brush for the separator line 
+        Dim lineBrush As Brush = New SolidBrush(Color.FromArgb(190, 195, 203)) ' Creating a brush for the separator line 
         ' Height 7 gives 7 - 3.5 - 1 = 2.5, which CInt rounds to even, giving 2.
         Dim y As Integer = CInt(r.Bottom - r.Height / 2 - 1) ' Calculating the y coordinate 
         Dim [begin] As Integer = r.Left + 25 ' Calculating the left margin 
         Dim [end] As Integer = r.Right - 3 ' Calculating the right margin 
-        Using pen As New Pen(linePen)
+        Using pen As New Pen(lineBrush)
             e.Graphics.DrawLine(pen, [begin], y, [end], y) ' Drawing the line 
         End Using
         ' The brushes are released at once, not left to finalization.
         backBrush.Dispose()
-        linePen.Dispose()
+        lineBrush.Dispose()
     End Sub
 End Class
