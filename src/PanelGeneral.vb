@@ -89,7 +89,7 @@ Public Class PanelGeneral
     ''' <summary>
     ''' Create shortcut
     ''' </summary>
-    Private Sub CreateShortCut(ByVal TargetName As String, ByVal ShortCutName As String)
+    Private Sub CreateShortCut(ByVal TargetPath As String, ByVal ShortCutName As String)
 
         Try
 
@@ -97,9 +97,9 @@ Public Class PanelGeneral
             Dim wshshell As New IWshRuntimeLibrary.WshShell
 
             Dim DesktopPath As String = Environment.GetFolderPath(Environment.SpecialFolder.CommonDesktopDirectory)
-            Dim iwc As IWshRuntimeLibrary.IWshShortcut = wshshell.CreateShortcut(DesktopPath & "\" & ShortCutName & ".lnk") ' location where shortcut should be created
-            iwc.TargetPath = TargetName
-            iwc.Save()
+            Dim Shortcut As IWshRuntimeLibrary.IWshShortcut = wshshell.CreateShortcut(DesktopPath & "\" & ShortCutName & ".lnk") ' location where shortcut should be created
+            Shortcut.TargetPath = TargetPath
+            Shortcut.Save()
 
         Catch ex As Exception
         End Try
